@@ -377,7 +377,7 @@ Module Declarations
         vC1FG.Redraw = True
     End Sub
 
-    Public Sub RemplirC1Combo(ByRef C1vCombo As C1.Win.C1List.C1Combo, ByVal strTitre As String, ByVal vNomTable As String, ByVal NbChamp As Int16, ByVal strTitreCols As String, ByVal strListeChamps As String, ByVal ClauseWhere As String, ByVal strOrderBy As String, ByVal Rien As Boolean, ByVal Tout As Boolean, ByVal Nouveau As Boolean, ByVal Chercher As Boolean)
+    Public Sub RemplirC1Combo(ByRef C1vCombo As C1.Win.C1List.C1Combo, ByVal strTitre As String, ByVal vNomTable As String, ByVal NbChamp As Int16, ByVal strTitreCols As String, ByVal strListeChamps As String, ByVal ClauseWhere As String, ByVal strOrderBy As String, Optional ByVal Rien As Boolean = False, Optional ByVal Tout As Boolean = False, Optional ByVal Nouveau As Boolean = False, Optional ByVal Chercher As Boolean = False)
         Dim RsMetier As DataSet
         Dim vCh As String
         Dim i As Integer

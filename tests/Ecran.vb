@@ -1,0 +1,96 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's forms as a user would: a new database in a folder of its own, the
+''' program's own login, and answers to the modal windows the program opens. Every FrmMessage that
+''' no test answers is read into Messages and closed.
+''' </summary>
+Public Class Ecran
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Dossier As String = Path.Combine(Path.GetTempPath(), "ikaizen-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly attentes As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly minuteur As New Timer With {.Interval = 40}
+    Private erreur As Exception
+
+    Public Sub New()
+        Directory.CreateDirectory(Dossier)
+        Dim programme As String = AppDomain.CurrentDomain.BaseDirectory
+        File.Copy(Path.Combine(programme, "iKaizen.ini"), Path.Combine(Dossier, "iKaizen.ini"))
+        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
+            cnx.Open()
+            Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(programme, "iKaizen.sql")), cnx)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Directory.SetCurrentDirectory(Dossier)
+        vgTransaction = Nothing
+        AddHandler minuteur.Tick, AddressOf Surveiller
+        minuteur.Start()
+    End Sub
+
+    ''' <summary>Runs action on the next visible form of type T, from inside its modal loop.</summary>
+    Public Sub Quand(Of T As Form)(action As Action(Of T))
+        attentes.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(CType(f, T))))
+    End Sub
+
+    Private Sub Surveiller(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible Then Continue For
+            Dim i As Integer = attentes.FindIndex(Function(a) a.Key Is f.GetType())
+            If i >= 0 Then
+                Dim action As Action(Of Form) = attentes(i).Value
+                attentes.RemoveAt(i)
+                Try
+                    action(f)
+                Catch ex As Exception
+                    If erreur Is Nothing Then erreur = ex
+                    f.Hide()
+                End Try
+                Return
+            ElseIf TypeOf f Is FrmMessage Then
+                Messages.Add(CType(f, FrmMessage).lblTexte.Text)
+                f.Close()
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Logs in through frmMdP; body runs while the main window is open, then it is hidden.</summary>
+    Public Sub Connecter(body As Action(Of FrmPrincipale_Kaizen), Optional utilisateur As String = "IKA", Optional motDePasse As String = Nothing)
+        Dim mdp As New frmMdP
+        mdp.Show()
+        mdp.TxtMdP0.Text = utilisateur
+        If motDePasse IsNot Nothing Then mdp.TxtMdP1.Text = motDePasse
+        Quand(Of FrmPrincipale_Kaizen)(Sub(principale)
+                                           Try
+                                               body(principale)
+                                           Finally
+                                               principale.Hide()
+                                           End Try
+                                       End Sub)
+        mdp.CmdVA0.PerformClick()
+        If Not mdp.IsDisposed Then mdp.Close()
+        If erreur IsNot Nothing Then Throw New Exception("Erreur dans l'écran", erreur)
+    End Sub
+
+    ''' <summary>Reads one value from the program's database.</summary>
+    Public Function Lire(sql As String) As Object
+        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
+            cnx.Open()
+            Using cmd As New SqliteCommand(sql, cnx)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        minuteur.Dispose()
+        If vgCnnKaizen IsNot Nothing Then vgCnnKaizen.Close()
+        vgCnnKaizen = Nothing
+    End Sub
+End Class
