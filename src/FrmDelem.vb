@@ -21,6 +21,9 @@ Friend Class FrmDElem
     Dim ValCle As String
 
     Private Sub CmdVa0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdVA0.Click
+        ' The insert or update gets a DataSet of its own, so a refused save leaves the list's DataSet
+        ' for Cancel to show again.
+        Dim dsMaj As DataSet
         Try
             ' Codes are stored in upper case. The SUGGESTION checks compare the displayed code, so
             ' they depend on this.
@@ -28,57 +31,57 @@ Friend Class FrmDElem
             Select Case NumDelem
                 Case 0 'categorie pro
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into categpro values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into categpro values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update categpro set idcategpro=" & FcStr(TxtDElem0.Text) & ",libcategpro=" & FcStr(TxtDElem1.Text) & " where idcategpro=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update categpro set idcategpro=" & FcStr(TxtDElem0.Text) & ",libcategpro=" & FcStr(TxtDElem1.Text) & " where idcategpro=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 1 'service
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into services values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into services values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update services set idservice=" & FcStr(TxtDElem0.Text) & ",libservice=" & FcStr(TxtDElem1.Text) & " where idservice=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update services set idservice=" & FcStr(TxtDElem0.Text) & ",libservice=" & FcStr(TxtDElem1.Text) & " where idservice=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 2 'pilier
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into piliers values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into piliers values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update piliers set idpilier=" & FcStr(TxtDElem0.Text) & ",libpilier=" & FcStr(TxtDElem1.Text) & " where idpilier=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update piliers set idpilier=" & FcStr(TxtDElem0.Text) & ",libpilier=" & FcStr(TxtDElem1.Text) & " where idpilier=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 3 'source
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into sources values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into sources values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update sources set idsource=" & FcStr(TxtDElem0.Text) & ",libsource=" & FcStr(TxtDElem1.Text) & " where idsource=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update sources set idsource=" & FcStr(TxtDElem0.Text) & ",libsource=" & FcStr(TxtDElem1.Text) & " where idsource=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 4 'perte
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into pertes values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into pertes values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update pertes set idperte=" & FcStr(TxtDElem0.Text) & ",libperte=" & FcStr(TxtDElem1.Text) & " where idperte=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update pertes set idperte=" & FcStr(TxtDElem0.Text) & ",libperte=" & FcStr(TxtDElem1.Text) & " where idperte=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 5
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into secteur values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into secteur values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update secteur set idsecteur=" & FcStr(TxtDElem0.Text) & ",libsecteur=" & FcStr(TxtDElem1.Text) & " where idsecteur=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update secteur set idsecteur=" & FcStr(TxtDElem0.Text) & ",libsecteur=" & FcStr(TxtDElem1.Text) & " where idsecteur=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 6
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into postemachine values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into postemachine values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update postemachine set idposte=" & FcStr(TxtDElem0.Text) & ",libposte=" & FcStr(TxtDElem1.Text) & " where idposte=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update postemachine set idposte=" & FcStr(TxtDElem0.Text) & ",libposte=" & FcStr(TxtDElem1.Text) & " where idposte=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 7
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into outils values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into outils values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update outils set idoutil=" & FcStr(TxtDElem0.Text) & ",liboutil=" & FcStr(TxtDElem1.Text) & " where idoutil=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update outils set idoutil=" & FcStr(TxtDElem0.Text) & ",liboutil=" & FcStr(TxtDElem1.Text) & " where idoutil=" & FcStr(ValCle), dsMaj)
                     End If
                 Case 8
                     If NumActionEnCours = 0 Then
-                        OuvrirDataSet("insert into typeproj values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", odataset)
+                        OuvrirDataSet("insert into typeproj values(" & FcStr(TxtDElem0.Text) & "," & FcStr(TxtDElem1.Text) & ")", dsMaj)
                     Else
-                        OuvrirDataSet("update typeproj set idtype=" & FcStr(TxtDElem0.Text) & ",libtype=" & FcStr(TxtDElem1.Text) & " where idtype=" & FcStr(ValCle), odataset)
+                        OuvrirDataSet("update typeproj set idtype=" & FcStr(TxtDElem0.Text) & ",libtype=" & FcStr(TxtDElem1.Text) & " where idtype=" & FcStr(ValCle), dsMaj)
                     End If
             End Select
             ' Keep the new code so the saved entry can be reselected after the reload below.

@@ -45,12 +45,16 @@ Public Class Ecran
             If i >= 0 Then
                 Dim action As Action(Of Form) = attentes(i).Value
                 attentes.RemoveAt(i)
-                Try
-                    action(f)
-                Catch ex As Exception
-                    If erreur Is Nothing Then erreur = ex
-                    f.Hide()
-                End Try
+                ' Run from the form's message loop, not from the timer: the timer waits for its
+                ' handler to return before it ticks again, and the action may open modal windows.
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        action(f)
+                                                    Catch ex As Exception
+                                                        If erreur Is Nothing Then erreur = ex
+                                                        f.Hide()
+                                                    End Try
+                                                End Sub))
                 Return
             ElseIf TypeOf f Is FrmMessage Then
                 Messages.Add(CType(f, FrmMessage).lblTexte.Text)
@@ -86,6 +90,20 @@ Public Class Ecran
                 Return cmd.ExecuteScalar()
             End Using
         End Using
+    End Function
+
+    ''' <summary>Reads rows from the program's database, their columns joined by "|".</summary>
+    Public Function LireLignes(sql As String) As String()
+        Dim lignes As New List(Of String)
+        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
+            cnx.Open()
+            Using cmd As New SqliteCommand(sql, cnx), lecteur As SqliteDataReader = cmd.ExecuteReader()
+                While lecteur.Read()
+                    lignes.Add(String.Join("|", Enumerable.Range(0, lecteur.FieldCount).Select(Function(i) Convert.ToString(lecteur.GetValue(i)))))
+                End While
+            End Using
+        End Using
+        Return lignes.ToArray()
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
