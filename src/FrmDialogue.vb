@@ -2,6 +2,7 @@ Option Strict Off
 Option Explicit On
 ''' <summary>
 ''' Confirmation box of EcranDialogue (default instance): OK leaves RetourValide True, Cancel False.
+''' Setting DialogResult ends ShowDialog and hides the form, which stays ready for the next question.
 ''' </summary>
 Friend Class FrmDialogue
 	Inherits System.Windows.Forms.Form
@@ -15,11 +16,11 @@ Friend Class FrmDialogue
 
 	Private Sub CmdVA0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdVA0.Click
 		RetourValide = True
-		Me.Hide()
+		Me.DialogResult = System.Windows.Forms.DialogResult.OK
 	End Sub
 
 	Private Sub CmdVA1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdVA1.Click
 		RetourValide = False
-		Me.Hide()
+		Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
 	End Sub
 End Class

@@ -45,4 +45,98 @@ Public Class ReferencesTests
             Assert.Empty(ecran.Messages)
         End Using
     End Sub
+
+    <Theory, MemberData(NameOf(Listes))>
+    Public Sub UnDoubleClicModifieLaLigneChoisieDansLaListeEtLaBase(bouton As String, table As String, cle As String)
+        Using ecran As New Ecran
+            Dim vues As String() = Nothing
+            Liste(ecran, bouton, Sub(f)
+                                     Saisir(f, f._TlbDElem_Button1, "ZZ1", "Premier")
+                                     Saisir(f, f._TlbDElem_Button1, "ZZ2", "Second")
+                                     Dim ligne As Integer = f.C1FGDelem.FindRow("ZZ1", 1, 0, True)
+                                     Cliquer(f.C1FGDelem, ligne, 2)
+                                     f.TxtDElem0.Text = "ZZ3"
+                                     f.TxtDElem1.Text = "Renommé"
+                                     f.CmdVA0.PerformClick()
+                                     vues = Lignes(f)
+                                 End Sub)
+            Assert.Contains("ZZ3|Renommé", vues)
+            Assert.DoesNotContain("ZZ1|Premier", vues)
+            Assert.Equal({"ZZ2|Second", "ZZ3|Renommé"}, ecran.LireLignes("select * from " & table & " where " & cle & "<>'SUGGESTION' order by 1"))
+        End Using
+    End Sub
+
+    <Theory, MemberData(NameOf(Listes))>
+    Public Sub UneSuppressionConfirmeeRetireLaLigneEtUneAnnuleeLaGarde(bouton As String, table As String, cle As String)
+        Using ecran As New Ecran
+            Dim apresAnnulation As String() = Nothing, apresConfirmation As String() = Nothing
+            Liste(ecran, bouton, Sub(f)
+                                     Saisir(f, f._TlbDElem_Button1, "ZZ1", "Premier")
+                                     Saisir(f, f._TlbDElem_Button1, "ZZ2", "Second")
+                                     Cliquer(f.C1FGDelem, f.C1FGDelem.FindRow("ZZ2", 1, 0, True))
+                                     ecran.Quand(Of FrmDialogue)(Sub(d) d.CmdVA1.PerformClick())
+                                     f._TlbDElem_Button5.PerformClick()
+                                     apresAnnulation = Lignes(f)
+                                     ecran.Quand(Of FrmDialogue)(Sub(d) d.CmdVA0.PerformClick())
+                                     f._TlbDElem_Button5.PerformClick()
+                                     apresConfirmation = Lignes(f)
+                                 End Sub)
+            Assert.Contains("ZZ2|Second", apresAnnulation)
+            Assert.DoesNotContain("ZZ2|Second", apresConfirmation)
+            Assert.Equal({"ZZ1|Premier"}, ecran.LireLignes("select * from " & table & " where " & cle & "<>'SUGGESTION' order by 1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaSourceSuggestionNeSeModifiePasNiNeSeSupprime()
+        Using ecran As New Ecran
+            Liste(ecran, "cmdSources", Sub(f)
+                                           Cliquer(f.C1FGDelem, f.C1FGDelem.FindRow("SUGGESTION", 1, 0, True))
+                                           f._TlbDElem_Button3.PerformClick()
+                                           Assert.False(f.CmdVA0.Visible)
+                                           ecran.Quand(Of FrmDialogue)(Sub(d) d.CmdVA0.PerformClick())
+                                           f._TlbDElem_Button5.PerformClick()
+                                       End Sub)
+            Assert.Equal({"Impossible de modifier cette donnée !", "Impossible de supprimer cette donnée !"}, ecran.Messages)
+            Assert.Equal({"SUGGESTION"}, ecran.LireLignes("select idsource from sources"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnCodeDejaPrisEstRefuseEtLAnnulationRemontreLaLigneChoisie()
+        Using ecran As New Ecran
+            Dim champs As String() = Nothing
+            Liste(ecran, "cmdServices", Sub(f)
+                                            Saisir(f, f._TlbDElem_Button1, "PROD", "Production")
+                                            Saisir(f, f._TlbDElem_Button1, "prod", "Doublon")
+                                            Assert.True(f.CmdVA0.Visible)
+                                            f.CmdVA1.PerformClick()
+                                            champs = {f.TxtDElem0.Text, f.TxtDElem1.Text}
+                                        End Sub)
+            Assert.Equal({"Saisie incorrecte !"}, ecran.Messages)
+            Assert.Equal({"PROD", "Production"}, champs)
+            Assert.Equal({"PROD|Production"}, ecran.LireLignes("select * from services"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeClicLesFlechesEtLeTriSuiventLaLigneChoisie()
+        Using ecran As New Ecran
+            Dim vus As New List(Of String)
+            Liste(ecran, "cmdPertes", Sub(f)
+                                          For Each code As String In {"B", "C", "A"}
+                                              Saisir(f, f._TlbDElem_Button1, code, "Perte " & code)
+                                          Next
+                                          vus.Add(f.C1FGDelem(0, 0) & "/" & f.C1FGDelem(0, 1))
+                                          Cliquer(f.C1FGDelem, 2)
+                                          vus.Add(f.TxtDElem0.Text)
+                                          Touche(f.C1FGDelem, Keys.Down)
+                                          vus.Add(f.TxtDElem0.Text)
+                                          CliquerEntete(f.C1FGDelem, 0)
+                                          CliquerEntete(f.C1FGDelem, 0)
+                                          vus.Add(String.Join(",", Lignes(f).Skip(1)) & " " & f.C1FGDelem.Row & " " & f.TxtDElem0.Text)
+                                      End Sub)
+            Assert.Equal({"Identifiant/Libellé", "B", "C", "C|Perte C,B|Perte B,A|Perte A 1 C"}, vus)
+        End Using
+    End Sub
 End Class
