@@ -188,7 +188,9 @@ Namespace Global.C1.Win.C1List
             OnTextChanged(e)
         End Sub
 
-        Private Sub Liste_Leave(sender As Object, e As EventArgs) Handles Liste.Leave
+        ''' <summary>LostFocus is raised when focus moves on to another control, not when the list drops down.</summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
             OnLostFocus(e)
         End Sub
     End Class

@@ -189,6 +189,7 @@ Namespace Global.C1.Win.C1FlexGrid
         Private courante As DataGridViewRow
         Private sensTri As ListSortDirection = ListSortDirection.Descending
         Private clicSurCellule As Boolean
+        Private etendreDerniere As Boolean
 
         Public ReadOnly Property Rows As RowCollection
         Public ReadOnly Property Cols As ColumnCollection
@@ -213,6 +214,7 @@ Namespace Global.C1.Win.C1FlexGrid
             AddHandler grille.KeyUp, AddressOf Grille_KeyUp
             AddHandler grille.ColumnHeaderMouseClick, AddressOf Grille_ColumnHeaderMouseClick
             AddHandler grille.HandleCreated, Sub(s, e) MontrerCourante()
+            AddHandler grille.Resize, Sub(s, e) EtirerDerniere()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -245,13 +247,19 @@ Namespace Global.C1.Win.C1FlexGrid
 
         Public WriteOnly Property ExtendLastCol As Boolean
             Set(value As Boolean)
-                For Each colonne As DataGridViewColumn In grille.Columns
-                    colonne.AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
-                Next
-                Dim derniere As DataGridViewColumn = grille.Columns.GetLastColumn(DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-                If value AndAlso derniere IsNot Nothing Then derniere.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                etendreDerniere = value
+                EtirerDerniere()
             End Set
         End Property
+
+        ''' <summary>With ExtendLastCol, the last visible column takes the width left over.</summary>
+        Private Sub EtirerDerniere()
+            Dim visibles As List(Of DataGridViewColumn) = grille.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).ToList()
+            If Not etendreDerniere OrElse visibles.Count = 0 Then Return
+            Dim derniere As DataGridViewColumn = visibles.Last()
+            Dim autres As Integer = visibles.Sum(Function(c) c.Width) - derniere.Width
+            derniere.Width = Math.Max(derniere.Width, grille.ClientSize.Width - autres - 3)
+        End Sub
 
         ''' <summary>Row 0 reads and writes the captions; a cell past the last row or column throws.</summary>
         Default Public Property Item(row As Integer, col As Integer) As Object
@@ -282,7 +290,7 @@ Namespace Global.C1.Win.C1FlexGrid
 
         Private Sub MontrerCourante()
             If courante Is Nothing OrElse Not grille.IsHandleCreated Then Return
-            Dim colonne As DataGridViewColumn = grille.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+            Dim colonne As DataGridViewColumn = grille.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(c) c.Visible)
             If colonne IsNot Nothing AndAlso (grille.CurrentCell Is Nothing OrElse grille.CurrentCell.OwningRow IsNot courante) Then grille.CurrentCell = courante.Cells(colonne.Index)
         End Sub
 
@@ -321,6 +329,7 @@ Namespace Global.C1.Win.C1FlexGrid
 
         Public Sub AutoSizeCols()
             grille.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            EtirerDerniere()
         End Sub
 
         ''' <summary>Writes every row, the caption row with IncludeFixedCells, to an .xls file.</summary>

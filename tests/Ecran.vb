@@ -16,6 +16,9 @@ Public Class Ecran
     Private ReadOnly attentes As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private ReadOnly minuteur As New Timer With {.Interval = 40}
     Private erreur As Exception
+    ''' <summary>What the program writes to standard output (the printing stand-in's lines).</summary>
+    Public ReadOnly Sortie As New StringWriter
+    Private ReadOnly sortieAvant As TextWriter = Console.Out
 
     Public Sub New()
         Directory.CreateDirectory(Dossier)
@@ -30,6 +33,7 @@ Public Class Ecran
         Directory.SetCurrentDirectory(Dossier)
         vgTransaction = Nothing
         AddHandler minuteur.Tick, AddressOf Surveiller
+        Console.SetOut(Sortie)
         minuteur.Start()
     End Sub
 
@@ -92,6 +96,18 @@ Public Class Ecran
         End Using
     End Function
 
+    ''' <summary>Runs statements on the program's database, to lay out a case.</summary>
+    Public Sub Executer(ParamArray sql As String())
+        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
+            cnx.Open()
+            For Each ordre As String In sql
+                Using cmd As New SqliteCommand(ordre, cnx)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
     ''' <summary>Reads rows from the program's database, their columns joined by "|".</summary>
     Public Function LireLignes(sql As String) As String()
         Dim lignes As New List(Of String)
@@ -108,6 +124,7 @@ Public Class Ecran
 
     Public Sub Dispose() Implements IDisposable.Dispose
         minuteur.Dispose()
+        Console.SetOut(sortieAvant)
         If vgCnnKaizen IsNot Nothing Then vgCnnKaizen.Close()
         vgCnnKaizen = Nothing
     End Sub

@@ -47,4 +47,18 @@ Public Module Utilisateur
         Envoyer(Tableau(grille), "OnKeyDown", New KeyEventArgs(touche))
         Envoyer(Tableau(grille), "OnKeyUp", New KeyEventArgs(touche))
     End Sub
+
+    ''' <summary>Enters the list, picks the row at index in its drop-down, and lets the drop-down close.</summary>
+    Public Sub Choisir(liste As C1Combo, index As Integer)
+        Dim boite As ComboBox = CType(liste.Controls(0), ComboBox)
+        liste.Select()
+        boite.SelectedIndex = index
+        Envoyer(boite, "OnSelectionChangeCommitted", EventArgs.Empty)
+        Envoyer(boite, "OnDropDownClosed", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>The first column of the list's rows, as the drop-down shows them.</summary>
+    Public Function Cles(liste As C1Combo) As String()
+        Return CType(liste.Controls(0), ComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
+    End Function
 End Module
