@@ -2,7 +2,8 @@ Option Strict Off
 Option Explicit On
 ''' <summary>
 ''' Caller sets iTypeChoix (0 for tools, otherwise staff) and calls Prechargement first; confirm and
-''' cancel only set RetourValide and hide the form.
+''' cancel only set RetourValide and hide the form (through DialogResult: under Mono, Hide left the
+''' calling screen disabled).
 ''' </summary>
 Public Class FrmChoixListe
     Public iTypeChoix As Short
@@ -54,12 +55,12 @@ Public Class FrmChoixListe
 
     Private Sub CmdVa0_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CmdVA0.Click
         RetourValide = True
-        Hide()
+        DialogResult = DialogResult.OK
     End Sub
 
     Private Sub CmdVA1_Click(sender As Object, e As EventArgs) Handles CmdVA1.Click
         RetourValide = False
-        Hide()
+        DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub cmdPlus_Click(sender As Object, e As EventArgs) Handles cmdPlus.Click

@@ -29,9 +29,9 @@ Friend Class FrmLienFichier
     Private Sub CmdVa0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdVA0.Click
 
         RetourValide = True
-        ' Hiding rather than closing keeps TxtFI1.Text readable by the caller after the dialog
-        ' returns.
-        Me.Hide()
+        ' DialogResult hides the dialog rather than closing it, which keeps TxtFI1.Text readable by
+        ' the caller after the dialog returns (under Mono, Hide left the calling screen disabled).
+        Me.DialogResult = DialogResult.OK
 
     End Sub
 	
@@ -55,7 +55,7 @@ Friend Class FrmLienFichier
     Private Sub CmdVA1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdVA1.Click
 
         RetourValide = False
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
 
     End Sub
 End Class

@@ -39,16 +39,16 @@ Friend Class FrmSaisieDate
             End If
         End If
 
-        ' Set before Hide, because hiding hands control back to the calling screen, which reads
-        ' this flag.
+        ' Set before DialogResult, because ending the dialog hands control back to the calling screen,
+        ' which reads this flag. Under Mono, ending it with Hide left the calling screen disabled.
         RetourValide = True
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
 
     End Sub
 	
     Private Sub CmdAN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdAN.Click
         RetourValide = False
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
 End Class

@@ -9,12 +9,13 @@ Imports C1.Win.C1List
 ''' </summary>
 Public Module Utilisateur
 
-    Private Sub Envoyer(cible As Control, methode As String, argument As EventArgs)
+    Public Sub Envoyer(cible As Control, methode As String, argument As EventArgs)
         cible.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {argument.GetType()}, Nothing).Invoke(cible, {argument})
     End Sub
 
     Private Sub CliquerEn(cible As Control, point As Point, nombre As Integer)
         Dim souris As New MouseEventArgs(MouseButtons.Left, nombre, point.X, point.Y, 0)
+        cible.Select()
         Envoyer(cible, "OnMouseDown", souris)
         Envoyer(cible, "OnMouseUp", souris)
         Envoyer(cible, "OnClick", souris)
