@@ -256,9 +256,9 @@ Friend Class FrmProjets
                 frm.Prechargement()
                 ' The first entry of each filter combo is treated as no filter, here and in every
                 ' query. Only a real choice is copied into the new project.
-                If C1Cbo_Type.SelectedIndex > 0 Then frm.C1Cbo_Type.Text = FcStr(C1Cbo_Type.Text)
-                If C1Cbo_Pilote.SelectedIndex > 0 Then frm.C1Cbo_Pilote.Text = FcStr(C1Cbo_Pilote.Text)
-                If C1Cbo_Pilier.SelectedIndex > 0 Then frm.C1Cbo_Pilier.Text = FcStr(C1Cbo_Pilier.Text)
+                If C1Cbo_Type.SelectedIndex > 0 Then frm.C1Cbo_Type.Text = C1Cbo_Type.Text
+                If C1Cbo_Pilote.SelectedIndex > 0 Then frm.C1Cbo_Pilote.Text = C1Cbo_Pilote.Text
+                If C1Cbo_Pilier.SelectedIndex > 0 Then frm.C1Cbo_Pilier.Text = C1Cbo_Pilier.Text
 
                 frm.ShowDialog()
 
@@ -537,9 +537,10 @@ Friend Class FrmProjets
     ''' <summary>
     ''' Moving focus to the toolbar makes the combo lose focus, which reloads the list with the
     ''' chosen filter.
+    ''' The toolbar is made the active control directly: Mono's ToolStrip.Select does not take focus.
     ''' </summary>
     Private Sub C1Cbo_Close(sender As Object, e As EventArgs) Handles C1Cbo_Pilote.Close, C1Cbo_Pilier.Close, C1Cbo_Type.Close
-        TlbCdes.Select()
+        ActiveControl = TlbCdes
     End Sub
     ''' <summary>
     ''' Reloads on every loss of focus, even when the value did not change.

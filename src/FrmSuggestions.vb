@@ -496,9 +496,10 @@ Friend Class FrmSuggestions
     ''' <summary>
     ''' Moving focus to the toolbar makes the combo lose focus, and that LostFocus handler reloads
     ''' the list. Picking an entry therefore refreshes the grid without leaving the combo by hand.
+    ''' The toolbar is made the active control directly: Mono's ToolStrip.Select does not take focus.
     ''' </summary>
     Private Sub C1Cbo_Close(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1Cbo_Chef.Close, C1Cbo_Emetteurs.Close
-        TlbCdes.Select()
+        ActiveControl = TlbCdes
     End Sub
 
     Private Sub C1Cbo_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1Cbo_Chef.LostFocus, C1Cbo_Emetteurs.LostFocus

@@ -188,7 +188,6 @@ Namespace Global.C1.Win.C1FlexGrid
         ''' <summary>The current data row; DataGridView rows keep their identity when sorted.</summary>
         Private courante As DataGridViewRow
         Private sensTri As ListSortDirection = ListSortDirection.Descending
-        Private clicSurCellule As Boolean
         Private etendreDerniere As Boolean
 
         Public ReadOnly Property Rows As RowCollection
@@ -209,8 +208,8 @@ Namespace Global.C1.Win.C1FlexGrid
             Cols = New ColumnCollection(grille)
             Controls.Add(grille)
             AddHandler grille.CellMouseDown, AddressOf Grille_CellMouseDown
-            AddHandler grille.Click, Sub(s, e) If clicSurCellule Then OnClick(e)
-            AddHandler grille.DoubleClick, Sub(s, e) If clicSurCellule Then OnDoubleClick(e)
+            AddHandler grille.Click, Sub(s, e) OnClick(e)
+            AddHandler grille.DoubleClick, Sub(s, e) OnDoubleClick(e)
             AddHandler grille.KeyUp, AddressOf Grille_KeyUp
             AddHandler grille.ColumnHeaderMouseClick, AddressOf Grille_ColumnHeaderMouseClick
             AddHandler grille.HandleCreated, Sub(s, e) MontrerCourante()
@@ -349,8 +348,7 @@ Namespace Global.C1.Win.C1FlexGrid
         End Sub
 
         Private Sub Grille_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs)
-            clicSurCellule = e.RowIndex >= 0
-            If clicSurCellule Then courante = grille.Rows(e.RowIndex)
+            If e.RowIndex >= 0 Then courante = grille.Rows(e.RowIndex)
         End Sub
 
         Private Sub Grille_KeyUp(sender As Object, e As KeyEventArgs)

@@ -189,7 +189,6 @@ Public Class SuggestionsTests
             ecran.Executer(Suggestion("S1", "M02", 3, 2, 0), Suggestion("S2", "C01", 1, 2, 0))
             Suggestions(ecran, Sub(f)
                                    Choisir(f.C1Cbo_Emetteurs, Array.IndexOf(Cles(f.C1Cbo_Emetteurs), "M02"))
-                                   Cliquer(f.C1FGSuggest, 1)
                                    f._TlbCdes_Button13.PerformClick()
                                End Sub)
             Dim debut As String = Today.AddDays(-3).ToString("yyyy,MM,dd"), fin As String = Today.ToString("yyyy,MM,dd")
