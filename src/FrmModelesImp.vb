@@ -84,9 +84,10 @@ Partial Public Class FrmModelesImp
 
 
                         ' The parent is read before removal, then selected so the fields and
-                        ' toolbar are refreshed for it.
+                        ' toolbar are refreshed for it. The node removes itself from its branch:
+                        ' Mono's Nodes.Remove only looks among the root nodes.
                         Dim node = TrvModImp.SelectedNode.Parent
-                        TrvModImp.Nodes.Remove(TrvModImp.SelectedNode)
+                        TrvModImp.SelectedNode.Remove()
                         TrvModImp.SelectedNode = node
 
                         MajChampsModImp()

@@ -84,6 +84,7 @@ Public Class FrmUtilisateurs
         ChkDr2.Checked = True
         TxtNomChef.Text = ""
         C1Cbo_Em.SelectedIndex = 0
+        strEmetteur = ""
     End Sub
     Private Sub AfficheDonnee()
 

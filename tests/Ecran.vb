@@ -13,7 +13,7 @@ Public Class Ecran
 
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Dossier As String = Path.Combine(Path.GetTempPath(), "ikaizen-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly attentes As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly attentes As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private ReadOnly minuteur As New Timer With {.Interval = 40}
     Private erreur As Exception
     ''' <summary>What the program writes to standard output (the printing stand-in's lines).</summary>
@@ -39,13 +39,18 @@ Public Class Ecran
 
     ''' <summary>Runs action on the next visible form of type T, from inside its modal loop.</summary>
     Public Sub Quand(Of T As Form)(action As Action(Of T))
-        attentes.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(CType(f, T))))
+        attentes.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) f.GetType() Is GetType(T), Sub(f) action(CType(f, T))))
+    End Sub
+
+    ''' <summary>Runs action on the next visible window with this title (a common dialog's).</summary>
+    Public Sub Quand(titre As String, action As Action(Of Form))
+        attentes.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) f.Text = titre, action))
     End Sub
 
     Private Sub Surveiller(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible Then Continue For
-            Dim i As Integer = attentes.FindIndex(Function(a) a.Key Is f.GetType())
+            Dim i As Integer = attentes.FindIndex(Function(a) a.Key(f))
             If i >= 0 Then
                 Dim action As Action(Of Form) = attentes(i).Value
                 attentes.RemoveAt(i)
