@@ -132,5 +132,7 @@ Public Class Ecran
         Console.SetOut(sortieAvant)
         If vgCnnKaizen IsNot Nothing Then vgCnnKaizen.Close()
         vgCnnKaizen = Nothing
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Directory.Delete(Dossier, True)
     End Sub
 End Class

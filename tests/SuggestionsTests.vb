@@ -167,12 +167,10 @@ Public Class SuggestionsTests
         Using ecran As New Ecran
             ecran.Executer(Equipe)
             ecran.Executer(Suggestion("S1", "M02", 3, 2, 0), Suggestion("S2", "C01", 1, 10, 1))
-            Dim fichier As String = Path.Combine(ecran.Dossier, "export.xls")
+            ecran.Executer("update utilisateurs set repertoire='" & ecran.Dossier & "'")
+            Dim fichier As String = Path.Combine(ecran.Dossier, "Suggestions" & Today.ToString("dd_MM_yy") & ".xls")
             Suggestions(ecran, Sub(f)
-                                   ecran.Quand(Of FrmLienFichier)(Sub(l)
-                                                                      l.TxtFI1.Text = fichier
-                                                                      l.CmdVA0.PerformClick()
-                                                                  End Sub)
+                                   ecran.Quand(Of FrmLienFichier)(Sub(l) l.CmdVA0.PerformClick())
                                    f._TlbCdes_Button11.PerformClick()
                                End Sub)
             Dim feuille = New HSSFWorkbook(File.OpenRead(fichier)).GetSheet("Suggestions")
@@ -188,7 +186,8 @@ Public Class SuggestionsTests
             ecran.Executer(Equipe)
             ecran.Executer(Suggestion("S1", "M02", 3, 2, 0), Suggestion("S2", "C01", 1, 2, 0))
             Suggestions(ecran, Sub(f)
-                                   Choisir(f.C1Cbo_Emetteurs, Array.IndexOf(Cles(f.C1Cbo_Emetteurs), "M02"))
+                                   Assert.Equal({"Toutes les valeurs", "M02", "C01"}, Cles(f.C1Cbo_Emetteurs))
+                                   Choisir(f.C1Cbo_Emetteurs, 1)
                                    f._TlbCdes_Button13.PerformClick()
                                End Sub)
             Dim debut As String = Today.AddDays(-3).ToString("yyyy,MM,dd"), fin As String = Today.ToString("yyyy,MM,dd")
@@ -251,6 +250,31 @@ Public Class SuggestionsTests
                           "Action impossible : cette suggestion a déjà été traitée.",
                           "Suppression interdite : vous n'êtes pas le chef d'équipe de cette suggestion.",
                           "Action interdite : vous n'êtes chef d'équipe."}, ecran.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaDateTapeeRecoitSesSeparateursEtUneDateFausseDevientCelleDuJour()
+        Using ecran As New Ecran
+            ecran.Executer(Equipe)
+            Dim vues As New List(Of String)
+            Suggestions(ecran, Sub(f)
+                                   ecran.Quand(Of FrmEnteteSuggest)(Sub(s)
+                                                                        s.TxtSuggest1.Select()
+                                                                        s.TxtSuggest1.Text = ""
+                                                                        For Each touche As Char In "15a122026"
+                                                                            s.TxtSuggest1.SelectionStart = s.TxtSuggest1.TextLength
+                                                                            s.TxtSuggest1.SelectedText = touche
+                                                                        Next
+                                                                        vues.Add(s.TxtSuggest1.Text)
+                                                                        s.TxtSuggest1.Text = "31/02/2026"
+                                                                        s.TxtSuggest3.Select()
+                                                                        vues.Add(s.TxtSuggest1.Text)
+                                                                        s.CmdVa1.PerformClick()
+                                                                    End Sub)
+                                   f._TlbCdes_Button1.PerformClick()
+                               End Sub)
+            Assert.Equal({"15/12/2026", Today.ToString("dd/MM/yyyy")}, vues)
         End Using
     End Sub
 End Class
