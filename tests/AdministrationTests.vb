@@ -4,17 +4,13 @@ Imports System.IO
 Public Class AdministrationTests
 
     Private Shared Sub Administration(Of T As Form)(ecran As Ecran, bouton As Func(Of FrmAdministration, Button), job As Action(Of T), fermer As Action(Of T))
-        ecran.Connecter(Sub(principale)
-                            ecran.Quand(Of FrmAdministration)(Sub(a)
-                                                                  ecran.Quand(Of T)(Sub(f)
-                                                                                        job(f)
-                                                                                        fermer(f)
-                                                                                    End Sub)
-                                                                  bouton(a).PerformClick()
-                                                                  a.Close()
-                                                              End Sub)
-                            principale.cmdAdmin.PerformClick()
-                        End Sub)
+        ecran.Ouvrir(Of FrmAdministration)(Function(p) p.cmdAdmin, Sub(a)
+                                                                       ecran.Quand(Of T)(Sub(f)
+                                                                                             job(f)
+                                                                                             fermer(f)
+                                                                                         End Sub)
+                                                                       bouton(a).PerformClick()
+                                                                   End Sub, Sub(a) a.Close())
     End Sub
 
     Private Shared Sub Utilisateurs(ecran As Ecran, job As Action(Of FrmUtilisateurs))
@@ -121,6 +117,7 @@ Public Class AdministrationTests
                                                        Controles(d).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fichier
                                                        Bouton(d, "Open")
                                                    End Sub)
+                               f.ComDialogOpen.InitialDirectory = ecran.Dossier
                                f.CmdModImp.PerformClick()
                                f.RdbModImp1.Checked = True
                                f.CmdVA0.PerformClick()

@@ -91,6 +91,17 @@ Public Class Ecran
         If erreur IsNot Nothing Then Throw New Exception("Erreur dans l'écran", erreur)
     End Sub
 
+    ''' <summary>Logs in, opens T with a main window button, runs job in it, then closes it.</summary>
+    Public Sub Ouvrir(Of T As Form)(bouton As Func(Of FrmPrincipale_Kaizen, Button), job As Action(Of T), fermer As Action(Of T), Optional utilisateur As String = "IKA", Optional motDePasse As String = Nothing)
+        Connecter(Sub(principale)
+                      Quand(Of T)(Sub(f)
+                                      job(f)
+                                      fermer(f)
+                                  End Sub)
+                      bouton(principale).PerformClick()
+                  End Sub, utilisateur, motDePasse)
+    End Sub
+
     ''' <summary>Reads one value from the program's database.</summary>
     Public Function Lire(sql As String) As Object
         Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))

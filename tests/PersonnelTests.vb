@@ -4,13 +4,7 @@ Imports System.IO
 Public Class PersonnelTests
 
     Private Shared Sub Personnel(ecran As Ecran, job As Action(Of FrmIntervenants))
-        ecran.Connecter(Sub(principale)
-                            ecran.Quand(Of FrmIntervenants)(Sub(f)
-                                                                job(f)
-                                                                f._TlbInterv_Button9.PerformClick()
-                                                            End Sub)
-                            principale.cmdPersonnel.PerformClick()
-                        End Sub)
+        ecran.Ouvrir(Of FrmIntervenants)(Function(p) p.cmdPersonnel, job, Sub(f) f._TlbInterv_Button9.PerformClick())
     End Sub
 
     Private Shared Sub Saisir(f As FrmIntervenants, matricule As String, nom As String, prenom As String, Optional chef As Boolean = False)

@@ -15,13 +15,7 @@ Public Class ProjetsTests
     End Function
 
     Private Shared Sub Projets(ecran As Ecran, job As Action(Of FrmProjets))
-        ecran.Connecter(Sub(principale)
-                            ecran.Quand(Of FrmProjets)(Sub(f)
-                                                           job(f)
-                                                           f._TlbCdes_Button13.PerformClick()
-                                                       End Sub)
-                            principale.cmdProjets.PerformClick()
-                        End Sub)
+        ecran.Ouvrir(Of FrmProjets)(Function(p) p.cmdProjets, job, Sub(f) f._TlbCdes_Button13.PerformClick())
     End Sub
 
     ''' <summary>Picks rows of the list in FrmChoixListe, opened by a double-click on a grid of the project.</summary>
@@ -207,8 +201,7 @@ Public Class ProjetsTests
             ecran.Executer(Listes)
             ecran.Executer("insert into suggestions values('S1','M02','C01','" & Today.AddDays(-2).ToString("yyyy-MM-dd") & "','Bac','Constat','Un bac par pièce',2,0)")
             Dim prerempli As String = Nothing, peinte As String = Nothing
-            ecran.Connecter(Sub(principale)
-                                ecran.Quand(Of FrmSuggestions)(Sub(f)
+            ecran.Ouvrir(Of FrmSuggestions)(Function(principale) principale.cmdSuggestions, Sub(f)
                                                                    ecran.Quand(Of FrmGererSuggestion)(Sub(g)
                                                                                                           g.RdbChoix3.Checked = True
                                                                                                           g.CmdVA0.PerformClick()
@@ -222,10 +215,7 @@ Public Class ProjetsTests
                                                                                                    End Sub)
                                                                    f._TlbCdes_Button9.PerformClick()
                                                                    peinte = Colonnes(f.C1FGSuggest, 1, 0, 7) & " " & f.C1FGSuggest.GetCellRange(1, 1, 1, 1).Style.Name
-                                                                   f._TlbCdes_Button15.PerformClick()
-                                                               End Sub)
-                                principale.cmdSuggestions.PerformClick()
-                            End Sub)
+                                                               End Sub, Sub(f) f._TlbCdes_Button15.PerformClick())
             Assert.Equal("M02|Durand Paul|SUGGESTION|S1|Bac|Un bac par pièce", prerempli)
             Assert.Equal("S1|5 FiniStyle", peinte)
             Assert.Equal({"S1|5|1"}, ecran.LireLignes("select idsuggest,points,etat from suggestions"))

@@ -10,13 +10,8 @@ Public Class ReferencesTests
 
     ''' <summary>Opens the list from its main window button and runs the job in it.</summary>
     Private Shared Sub Liste(ecran As Ecran, bouton As String, job As Action(Of FrmDElem))
-        ecran.Connecter(Sub(principale)
-                            ecran.Quand(Of FrmDElem)(Sub(f)
-                                                         job(f)
-                                                         f._TlbDElem_Button7.PerformClick()
-                                                     End Sub)
-                            CType(principale.GetType().GetProperty(bouton, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(principale), Button).PerformClick()
-                        End Sub)
+        ecran.Ouvrir(Of FrmDElem)(Function(p) CType(p.GetType().GetProperty(bouton, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(p), Button),
+                                  job, Sub(f) f._TlbDElem_Button7.PerformClick())
     End Sub
 
     Private Shared Sub Saisir(f As FrmDElem, bouton As ToolStripButton, code As String, libelle As String)

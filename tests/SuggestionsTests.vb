@@ -15,13 +15,7 @@ Public Class SuggestionsTests
     End Function
 
     Private Shared Sub Suggestions(ecran As Ecran, job As Action(Of FrmSuggestions), Optional utilisateur As String = "IKA", Optional motDePasse As String = Nothing)
-        ecran.Connecter(Sub(principale)
-                            ecran.Quand(Of FrmSuggestions)(Sub(f)
-                                                               job(f)
-                                                               f._TlbCdes_Button15.PerformClick()
-                                                           End Sub)
-                            principale.cmdSuggestions.PerformClick()
-                        End Sub, utilisateur, motDePasse)
+        ecran.Ouvrir(Of FrmSuggestions)(Function(p) p.cmdSuggestions, job, Sub(f) f._TlbCdes_Button15.PerformClick(), utilisateur, motDePasse)
     End Sub
 
     Private Shared Function Lignes(f As FrmSuggestions) As String()
