@@ -53,12 +53,12 @@
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 		Me.CancelButton = Me.CmdVA1
-		Me.ClientSize = New System.Drawing.Size(384, 140)
+		Me.ClientSize = New System.Drawing.Size(384, 150)
 		Me.ControlBox = False
 		Me.Controls.Add(Me.lblTexte)
 		Me.Controls.Add(Me.CmdVA0)
 		Me.Controls.Add(Me.CmdVA1)
-		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
 		Me.Name = "FrmDialogue"
 		Me.ShowInTaskbar = False
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

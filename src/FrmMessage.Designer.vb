@@ -46,11 +46,11 @@
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 		Me.CancelButton = Me.CmdOK
-		Me.ClientSize = New System.Drawing.Size(384, 116)
+		Me.ClientSize = New System.Drawing.Size(384, 126)
 		Me.ControlBox = False
 		Me.Controls.Add(Me.lblTexte)
 		Me.Controls.Add(Me.CmdOK)
-		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
 		Me.Name = "FrmMessage"
 		Me.ShowInTaskbar = False
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -98,17 +98,19 @@ Public Class ReferencesTests
     End Sub
 
     <Fact>
-    Public Sub UnCodeDejaPrisEstRefuseEtLAnnulationRemontreLaLigneChoisie()
+    Public Sub UnCodeDejaPrisOuVideEstRefuseEtLAnnulationRemontreLaLigneChoisie()
         Using ecran As New Ecran
             Dim champs As String() = Nothing
             Liste(ecran, "cmdServices", Sub(f)
                                             Saisir(f, f._TlbDElem_Button1, "PROD", "Production")
                                             Saisir(f, f._TlbDElem_Button1, "prod", "Doublon")
+                                            f.TxtDElem0.Text = ""
+                                            f.CmdVA0.PerformClick()
                                             Assert.True(f.CmdVA0.Visible)
                                             f.CmdVA1.PerformClick()
                                             champs = {f.TxtDElem0.Text, f.TxtDElem1.Text}
                                         End Sub)
-            Assert.Equal({"Saisie incorrecte !"}, ecran.Messages)
+            Assert.Equal({"Saisie incorrecte !", "Saisie incorrecte !"}, ecran.Messages)
             Assert.Equal({"PROD", "Production"}, champs)
             Assert.Equal({"PROD|Production"}, ecran.LireLignes("select * from services"))
         End Using
