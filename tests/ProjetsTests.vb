@@ -222,4 +222,30 @@ Public Class ProjetsTests
             Assert.Equal({"P001|S1|SUGGESTION|M02|C01"}, ecran.LireLignes("select idproj,idsuggest,idsource,mat_initiateur,mat_pilote from projets"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NouveauDansPosteOuvreLaListeDesPostesEtProposeLeNouveau()
+        Using ecran As New Ecran
+            ecran.Executer(Listes)
+            Dim offerts As String() = Nothing
+            Projets(ecran, Sub(f)
+                               ecran.Quand(Of FrmEnteteProjet)(Sub(p)
+                                                                   ecran.Quand(Of FrmDElem)(Sub(d)
+                                                                                                d._TlbDElem_Button1.PerformClick()
+                                                                                                d.TxtDElem0.Text = "PRESSE"
+                                                                                                d.TxtDElem1.Text = "Presse 3"
+                                                                                                d.CmdVA0.PerformClick()
+                                                                                                d._TlbDElem_Button7.PerformClick()
+                                                                                            End Sub)
+                                                                   Choisir(p.C1Cbo_Poste, 0)
+                                                                   p.C1Cbo_Perte.Select()
+                                                                   offerts = Cles(p.C1Cbo_Poste)
+                                                                   p.CmdVa1.PerformClick()
+                                                               End Sub)
+                               f._TlbCdes_Button1.PerformClick()
+                           End Sub)
+            Assert.Equal({"Nouveau", "PRESSE"}, offerts)
+            Assert.Equal({"PRESSE|Presse 3"}, ecran.LireLignes("select * from postemachine"))
+        End Using
+    End Sub
 End Class

@@ -271,4 +271,29 @@ Public Class SuggestionsTests
             Assert.Equal({"15/12/2026", Today.ToString("dd/MM/yyyy")}, vues)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NouveauDansEmetteurOuvreLePersonnelEtProposeLaNouvellePersonne()
+        Using ecran As New Ecran
+            ecran.Executer(Equipe)
+            Dim offerts As String() = Nothing
+            Suggestions(ecran, Sub(f)
+                                   ecran.Quand(Of FrmEnteteSuggest)(Sub(s)
+                                                                        ecran.Quand(Of FrmIntervenants)(Sub(i)
+                                                                                                            i._TlbInterv_Button1.PerformClick()
+                                                                                                            i.TxtInterv0.Text = "M05"
+                                                                                                            i.TxtInterv1.Text = "Blanc"
+                                                                                                            Choisir(i.C1Cbo_Chef, Array.IndexOf(Cles(i.C1Cbo_Chef), "C01"))
+                                                                                                            i.CmdVA0.PerformClick()
+                                                                                                            i._TlbInterv_Button9.PerformClick()
+                                                                                                        End Sub)
+                                                                        Choisir(s.C1Cbo_Em, 1)
+                                                                        offerts = Cles(s.C1Cbo_Em)
+                                                                        s.CmdVa1.PerformClick()
+                                                                    End Sub)
+                                   f._TlbCdes_Button1.PerformClick()
+                               End Sub)
+            Assert.Equal({"Aucun", "Nouveau", "M05", "M02", "C01"}, offerts)
+        End Using
+    End Sub
 End Class
