@@ -24,8 +24,7 @@ Public Class Ecran
         Directory.CreateDirectory(Dossier)
         Dim programme As String = AppDomain.CurrentDomain.BaseDirectory
         File.Copy(Path.Combine(programme, "iKaizen.ini"), Path.Combine(Dossier, "iKaizen.ini"))
-        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
-            cnx.Open()
+        Using cnx As SqliteConnection = Base()
             Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(programme, "iKaizen.sql")), cnx)
                 cmd.ExecuteNonQuery()
             End Using
@@ -102,10 +101,16 @@ Public Class Ecran
                   End Sub, utilisateur, motDePasse)
     End Sub
 
+    ''' <summary>An open connection to the program's database.</summary>
+    Private Function Base() As SqliteConnection
+        Dim cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
+        cnx.Open()
+        Return cnx
+    End Function
+
     ''' <summary>Reads one value from the program's database.</summary>
     Public Function Lire(sql As String) As Object
-        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
-            cnx.Open()
+        Using cnx As SqliteConnection = Base()
             Using cmd As New SqliteCommand(sql, cnx)
                 Return cmd.ExecuteScalar()
             End Using
@@ -114,8 +119,7 @@ Public Class Ecran
 
     ''' <summary>Runs statements on the program's database, to lay out a case.</summary>
     Public Sub Executer(ParamArray sql As String())
-        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
-            cnx.Open()
+        Using cnx As SqliteConnection = Base()
             For Each ordre As String In sql
                 Using cmd As New SqliteCommand(ordre, cnx)
                     cmd.ExecuteNonQuery()
@@ -127,8 +131,7 @@ Public Class Ecran
     ''' <summary>Reads rows from the program's database, their columns joined by "|".</summary>
     Public Function LireLignes(sql As String) As String()
         Dim lignes As New List(Of String)
-        Using cnx As New SqliteConnection("Data Source=" & Path.Combine(Dossier, "iKaizen.db"))
-            cnx.Open()
+        Using cnx As SqliteConnection = Base()
             Using cmd As New SqliteCommand(sql, cnx), lecteur As SqliteDataReader = cmd.ExecuteReader()
                 While lecteur.Read()
                     lignes.Add(String.Join("|", Enumerable.Range(0, lecteur.FieldCount).Select(Function(i) Convert.ToString(lecteur.GetValue(i)))))
