@@ -324,7 +324,7 @@ Friend Class FrmEnteteProjet
 	End Sub
 	Private Sub C1Cbo_Pilote_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles C1Cbo_Pilote.LostFocus
 		If C1Cbo_Pilote.SelectedIndex >= 0 Then
-			TxtPilote.Text = C1Cbo_Pilote.Text & RechercheNomPrenomPersonnel(C1Cbo_Pilote.Text)
+			TxtPilote.Text = C1Cbo_Pilote.Text & " : " & RechercheNomPrenomPersonnel(C1Cbo_Pilote.Text)
 		End If
 	End Sub
 

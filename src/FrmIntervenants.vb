@@ -93,6 +93,7 @@ Friend Class FrmIntervenants
         TxtInterv0.Text = ""
         TxtInterv1.Text = ""
         TxtInterv2.Text = ""
+        TxtEmail.Text = ""
         ' A new record starts as present, male, with no team leader or pilot flag.
         ChkPresent.CheckState = CheckState.Checked
         RdbHomme.Checked = True
@@ -347,16 +348,16 @@ Friend Class FrmIntervenants
             End If
 
             ' With no team leader chosen, the person is saved as their own team leader, so
-            ' per_matricule is never empty. strChef keeps that value until the next display or
-            ' combo change.
-            If strChef = "" Then
-                strChef = TxtInterv0.Text
+            ' per_matricule is never empty; strChef stays empty if the save is refused.
+            Dim strChefSaisi As String = strChef
+            If strChefSaisi = "" Then
+                strChefSaisi = TxtInterv0.Text
             End If
 
             If NumActionEnCours = 0 Then
 
                 ExecuteSQL("insert into personnel values(" & FcStr(TxtInterv0.Text) & _
-                    "," & FcStr(strCateg) & "," & FcStr(strChef) & "," & FcStr(strService) & "," & _
+                    "," & FcStr(strCateg) & "," & FcStr(strChefSaisi) & "," & FcStr(strService) & "," & _
                     FcStr(TxtInterv1.Text) & "," & FcStr(TxtInterv2.Text) & "," & CStr(vsexe) & "," & _
                     CStr(vchef) & "," & CStr(vpresent) & "," & CStr(vpilote) & "," & FcStr(TxtEmail.Text) & ")")
 
@@ -366,7 +367,7 @@ Friend Class FrmIntervenants
                 ' itself can be changed by this update.
                 ExecuteSQL("update personnel set matricule=" & FcStr(TxtInterv0.Text) & _
                     ",nom=" & FcStr(TxtInterv1.Text) & ",prenom=" & FcStr(TxtInterv2.Text) & _
-                    ",idcategpro=" & FcStr(strCateg) & ",per_matricule=" & FcStr(strChef) & ",idservice=" & FcStr(strService) & _
+                    ",idcategpro=" & FcStr(strCateg) & ",per_matricule=" & FcStr(strChefSaisi) & ",idservice=" & FcStr(strService) & _
                     ",sexe=" & CStr(vsexe) & ",chefequip=" & CStr(vchef) & ",situapers=" & CStr(vpresent) & ",peutpiloter=" & CStr(vpilote) & _
                     ",email=" & FcStr(TxtEmail.Text) &
                      " where matricule=" & FcStr(ValCle))

@@ -44,8 +44,11 @@ Public Class PersonnelTests
                                  vues.Add(Combos(f))
                                  Cliquer(f.C1FGInterv, f.C1FGInterv.FindRow("Durand", 1, 0, True))
                                  vues.Add(Combos(f))
+                                 f._TlbInterv_Button1.PerformClick()
+                                 vues.Add("e-mail=" & f.TxtEmail.Text)
+                                 f.CmdVA1.PerformClick()
                              End Sub)
-            Assert.Equal({"Durand Paul M02", "Martin Luc C01", "//C01/Martin Luc", "OUV/PROD/C01/Martin Luc"}, vues)
+            Assert.Equal({"Durand Paul M02", "Martin Luc C01", "//C01/Martin Luc", "OUV/PROD/C01/Martin Luc", "e-mail="}, vues)
             Assert.Equal({"C01||C01||Martin|Luc|1|1|1|0|", "M02|OUV|C01|PROD|Durand|Paul|0|0|1|0|p.durand@exemple.fr"}, ecran.LireLignes("select * from personnel order by 1"))
             Assert.Empty(ecran.Messages)
         End Using
@@ -152,12 +155,13 @@ Public Class PersonnelTests
                                  Saisir(f, "m02", "Autre", "Personne")
                                  f.CmdVA0.PerformClick()
                                  saisieOuverte = f.CmdVA0.Visible
-                                 f.CmdVA1.PerformClick()
+                                 f.TxtInterv0.Text = "m04"
+                                 f.CmdVA0.PerformClick()
                              End Sub)
             Assert.True(saisieOuverte)
             Assert.Single(ecran.Messages)
             Assert.StartsWith("Saisie incorrecte : ", ecran.Messages(0))
-            Assert.Equal({"Durand", "Martin"}, ecran.LireLignes("select nom from personnel order by nom"))
+            Assert.Equal({"Autre|M04|M04", "Durand|M02|C01", "Martin|C01|C01"}, ecran.LireLignes("select nom,matricule,per_matricule from personnel order by nom"))
         End Using
     End Sub
 End Class
