@@ -82,6 +82,7 @@ Imports System.Runtime.InteropServices
         Else : LireDate = False
         End If
         FrmSaisieDate.Close()
+        FrmSaisieDate.Dispose()
     End Function
 
     Public Function LirePlage(ByVal vPremDate As String, ByVal vDeuxDate As String) As Boolean
@@ -111,5 +112,6 @@ Imports System.Runtime.InteropServices
         Else : LirePlage = False
         End If
         FrmSaisieDate.Close()
+        FrmSaisieDate.Dispose()
     End Function
 End Class

@@ -128,6 +128,7 @@ Module Declarations
         Message.lblTexte.Text = strNumber & " : " & strDescription
         Cursor.Current = Cursors.Default
         Message.ShowDialog()
+        Message.Dispose()
 
     End Sub
 
@@ -138,6 +139,7 @@ Module Declarations
         Message.lblTexte.Text = strMess
         Cursor.Current = Cursors.Default
         Message.ShowDialog()
+        Message.Dispose()
     End Sub
 
     Public Sub EcranDialogue(ByVal strTitre As String, ByVal strTexte As String)
@@ -215,7 +217,7 @@ Module Declarations
                     End If
                 End If
             End If
-            FcNum = CSng(VarChamp).ToString()
+            FcNum = CDbl(VarChamp).ToString()
             FcNum = FcNum.Replace(",", ".")
             FcNum = FcNum.Replace("'", "''")
         Catch
@@ -322,7 +324,7 @@ Module Declarations
                     vCh = "" & vbTab & vDataset.Tables(0).Rows(l)(TabChamps(0))
 
                 Else
-                    vCh = CStr(vDataset.Tables(0).Rows(l)(TabChamps(0)))
+                    vCh = "" & vDataset.Tables(0).Rows(l)(TabChamps(0))
                 End If
                 For i = 1 To iNbCols - 1
                     If TabTypes(i) = "T" Then
@@ -358,7 +360,7 @@ Module Declarations
                 Next i
                 vC1FG.AddItem(vCh)
             Next l
-            For i = iStartCol To iNbCols - 1
+            For i = iStartCol To iNbCols - 1 + iStartCol
                 Select Case TabTypes(i - iStartCol)
                     Case "T"
                         vC1FG.Cols(i).TextAlign = C1.Win.C1FlexGrid.TextAlignEnum.LeftCenter
@@ -502,7 +504,11 @@ Module Declarations
         If IsNothing(vgTransaction) = False Then
             CmdSQL.Transaction = vgTransaction
         End If
-        CmdSQL.ExecuteNonQuery()
+        Try
+            CmdSQL.ExecuteNonQuery()
+        Finally
+            CmdSQL.Dispose()
+        End Try
         CmdSQL = Nothing
     End Sub
 

@@ -116,6 +116,7 @@ Friend Class FrmEnteteProjet
 				End If
 				i = i + 1
 			Loop
+			If Not blSortie Then ComposeNumProjet = ""
 		Catch
 			'rien : le 1er n° en sera un
 		End Try
@@ -177,22 +178,21 @@ Friend Class FrmEnteteProjet
 					End If
 				End If
 
-				vgIdProjet = TxtProj0.Text
-
 				'supprimer les outils
-				ExecuteSQL("delete from outilproj where idproj=" & FcStr(vgIdProjet))
+				ExecuteSQL("delete from outilproj where idproj=" & FcStr(TxtProj0.Text))
 				Dim j As Short
 				For j = 1 To C1FGOutils.Rows.Count - 1
-					ExecuteSQL("insert into outilproj values(" & FcStr(C1FGOutils.[Item](j, 1)) & "," & FcStr(vgIdProjet) & "," & FcNum(C1FGOutils.[Item](j, 0)) & ")")
+					ExecuteSQL("insert into outilproj values(" & FcStr(C1FGOutils.[Item](j, 1)) & "," & FcStr(TxtProj0.Text) & "," & FcNum(C1FGOutils.[Item](j, 0)) & ")")
 				Next
 
 				'supprimer les équipes :
-				ExecuteSQL("delete from equipproj where idproj=" & FcStr(vgIdProjet))
+				ExecuteSQL("delete from equipproj where idproj=" & FcStr(TxtProj0.Text))
 				For j = 1 To C1FGEquipes.Rows.Count - 1
-					ExecuteSQL("insert into equipproj values(" & FcStr(vgIdProjet) & "," & FcStr(C1FGEquipes.[Item](j, 1)) & "," & FcNum(C1FGEquipes.[Item](j, 0)) & ")")
+					ExecuteSQL("insert into equipproj values(" & FcStr(TxtProj0.Text) & "," & FcStr(C1FGEquipes.[Item](j, 1)) & "," & FcNum(C1FGEquipes.[Item](j, 0)) & ")")
 				Next
 
 				vgTransaction.Commit()
+				vgIdProjet = TxtProj0.Text
 				RetourValide = True
 				Me.Close()
 
@@ -279,6 +279,7 @@ Friend Class FrmEnteteProjet
 
 		End If
 		NewFrm.Close()
+		NewFrm.Dispose()
 
 	End Sub
 	Private Sub C1FGEquipes_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles C1FGEquipes.DoubleClick
@@ -304,6 +305,7 @@ Friend Class FrmEnteteProjet
 
 		End If
 		NewFrm.Close()
+		NewFrm.Dispose()
 
 	End Sub
 

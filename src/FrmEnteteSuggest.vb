@@ -113,6 +113,7 @@ Friend Class FrmEnteteSuggest
                 End If
                 i = i + 1
             End While
+            If Not boolOk Then ComposeNumSuggest = ""
         Catch
             TxtSuggest0.Text = "null"
         End Try
@@ -197,7 +198,11 @@ Friend Class FrmEnteteSuggest
             If C1Cbo_Em.SelectedIndex = 1 Then
                 Dim NewForm As New FrmIntervenants
                 NewForm.ShowDialog()
-                RemplirC1Combo(C1Cbo_Em, "Emetteur", "personnel", 3, "Matricule;Nom;Prénom", "matricule,nom,prenom", "where per_matricule=" & FcStr(vgIdPersUtil), "nom", True, False, True, False)
+                If vgBoolDroitParam Then
+                    RemplirC1Combo(C1Cbo_Em, "Emetteur", "personnel", 3, "Matricule;Nom;Prénom", "matricule,nom,prenom", IIf(vgTypeAction = 0, "where situapers=1", ""), "nom", True, False, True, False)
+                Else
+                    RemplirC1Combo(C1Cbo_Em, "Emetteur", "personnel", 3, "Matricule;Nom;Prénom", "matricule,nom,prenom", "where per_matricule=" & FcStr(vgIdPersUtil), "nom", True, False, True, False)
+                End If
             End If
             strEmetteur = ""
             TxtSuggest6.Text = ""

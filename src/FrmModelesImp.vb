@@ -297,8 +297,9 @@ Partial Public Class FrmModelesImp
             ComDialogOpen.Filter = "Fichiers modèles (*.rpt)|*.rpt"
             ComDialogOpen.FilterIndex = 1
 
-            ComDialogOpen.ShowDialog()
-            TxtModImp1.Text = ComDialogOpen.FileName()
+            If ComDialogOpen.ShowDialog() = DialogResult.OK Then
+                TxtModImp1.Text = ComDialogOpen.FileName()
+            End If
         Catch
         End Try
 

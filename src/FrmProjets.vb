@@ -342,6 +342,7 @@ Friend Class FrmProjets
                         If RetourValide Then
                             ExecuteSQL("delete from projets where idproj=" & FcStr(C1FGProjets(C1FGProjets.Row, 0)))
                             C1FGProjets.RemoveItem(C1FGProjets.Row)
+                            RemplirDetailsProjet()
                         End If
                     Else
                         EcranMessage("Suppression impossible : ce projet est en cours de réalisation.")
@@ -523,11 +524,14 @@ Friend Class FrmProjets
 
         DsObj.Dispose()
 
-        ' The first project is selected and its details loaded only when the query returned rows.
+        ' The first project is selected and its details loaded when the query returned rows;
+        ' otherwise the details are cleared.
         If C1FGProjets.Rows.Count > 1 Then
             C1FGProjets.AutoSizeCols()
             C1FGProjets.Row = 1
             RemplirDetailsProjet()
+        Else
+            EffaceDetail()
         End If
 
         C1FGProjets.Redraw = True

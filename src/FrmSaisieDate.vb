@@ -21,8 +21,8 @@ Friend Class FrmSaisieDate
         DateTimePicker2.Cursor = Cursors.Hand
         DateTimePicker3.Cursor = Cursors.Hand
 
-        DateTimePicker1.Format = DateTimePickerFormat.Long
-        DateTimePicker2.Format = DateTimePickerFormat.Long
+        DateTimePicker1.Format = DateTimePickerFormat.Custom
+        DateTimePicker2.Format = DateTimePickerFormat.Custom
         DateTimePicker3.Format = DateTimePickerFormat.Time
 
 

@@ -323,6 +323,7 @@ Partial Class FrmUtilisateurs
         Me.TxtUtil3.Location = New System.Drawing.Point(112, 96)
         Me.TxtUtil3.MaxLength = 20
         Me.TxtUtil3.Name = "TxtUtil3"
+        Me.TxtUtil3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.TxtUtil3.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.TxtUtil3.Size = New System.Drawing.Size(232, 20)
         Me.TxtUtil3.TabIndex = 26

@@ -59,6 +59,8 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbCommand
+        Implements IDisposable
+
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
         Public Property Transaction As OleDbTransaction
@@ -93,6 +95,9 @@ Namespace Global.System.Data.OleDb
             Next
             Return String.Join("'", morceaux)
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class OleDbDataAdapter

@@ -80,13 +80,14 @@ Public Class ProjetsTests
                                ecran.Quand(Of FrmEnteteProjet)(Sub(p)
                                                                    p.TxtProj2.Text = "Titre modifié"
                                                                    p.RdbPDCA3.Checked = True
+                                                                   p.TxtCouts.Text = "1234567,89"
                                                                    p.CmdVa0.PerformClick()
                                                                End Sub)
                                Cliquer(f.C1FGProjets, f.C1FGProjets.FindRow("P1", 1, 0, True), 2)
                                vue = Colonnes(f.C1FGProjets, f.C1FGProjets.Row, 0, 2, 3, 4, 5, 7) & " " & f.C1FGProjets.GetCellRange(f.C1FGProjets.Row, 1, f.C1FGProjets.Row, 1).Style.Name
                            End Sub)
             Assert.Equal("P1|Titre modifié|Act|AMEL|M02 : Durand - Paul|C01 : Martin - Luc FiniStyle", vue)
-            Assert.Equal({"P1|Titre modifié|4|AMEL|M02|C01|200|500"}, ecran.LireLignes("select idproj,titreproj,pdca,idtype,mat_initiateur,mat_pilote,couts,benefices from projets where idproj='P1'"))
+            Assert.Equal({"P1|Titre modifié|4|AMEL|M02|C01|1234567,89|500"}, ecran.LireLignes("select idproj,titreproj,pdca,idtype,mat_initiateur,mat_pilote,couts,benefices from projets where idproj='P1'"))
             Assert.Equal({"5S|P1|1"}, ecran.LireLignes("select * from outilproj"))
             Assert.Equal({"P1|M02|1"}, ecran.LireLignes("select * from equipproj"))
         End Using
@@ -104,10 +105,10 @@ Public Class ProjetsTests
                                Cliquer(f.C1FGProjets, f.C1FGProjets.FindRow("P1", 1, 0, True))
                                ecran.Quand(Of FrmDialogue)(Sub(d) d.CmdVA0.PerformClick())
                                f._TlbCdes_Button5.PerformClick()
-                               restants = Colonnes(f.C1FGProjets, 1, 0) & " " & f.C1FGProjets.Rows.Count
+                               restants = Colonnes(f.C1FGProjets, 1, 0) & " " & f.C1FGProjets.Rows.Count & " " & f.TxtDescription.Text
                            End Sub)
             Assert.Equal({"Suppression impossible : ce projet est en cours de réalisation."}, ecran.Messages)
-            Assert.Equal("P2 2", restants)
+            Assert.Equal("P2 2 Description P2", restants)
             Assert.Equal({"P2"}, ecran.LireLignes("select idproj from projets"))
         End Using
     End Sub

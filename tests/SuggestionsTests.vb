@@ -198,6 +198,7 @@ Public Class SuggestionsTests
             Suggestions(ecran, Sub(f)
                                    vues.Add(String.Join(",", Lignes(f).Select(Function(l) l.Split("|"c)(0))))
                                    ecran.Quand(Of FrmSaisieDate)(Sub(d)
+                                                                     vues.Add(d.DateTimePicker1.Text)
                                                                      d.DateTimePicker1.Value = Today.AddDays(-20)
                                                                      d.DateTimePicker2.Value = Today.AddDays(-5)
                                                                      d.cmdVA.PerformClick()
@@ -206,7 +207,7 @@ Public Class SuggestionsTests
                                    Envoyer(f.TxtDate0, "OnDoubleClick", EventArgs.Empty)
                                    vues.Add(f.TxtDate0.Text & "-" & f.TxtDate1.Text & " " & String.Join(",", Lignes(f).Select(Function(l) l.Split("|"c)(0))))
                                End Sub)
-            Assert.Equal({"S3,S2,S1", Today.AddDays(-20).ToString("dd/MM/yyyy") & "-" & Today.AddDays(-5).ToString("dd/MM/yyyy") & " S2"}, vues)
+            Assert.Equal({"S3,S2,S1", Today.AddDays(-30).ToString("dd/MM/yyyy"), Today.AddDays(-20).ToString("dd/MM/yyyy") & "-" & Today.AddDays(-5).ToString("dd/MM/yyyy") & " S2"}, vues)
         End Using
     End Sub
 
@@ -276,6 +277,7 @@ Public Class SuggestionsTests
     Public Sub NouveauDansEmetteurOuvreLePersonnelEtProposeLaNouvellePersonne()
         Using ecran As New Ecran
             ecran.Executer(Equipe)
+            ecran.Executer("insert into personnel values('M06',null,null,null,'Vidal','Eve',0,0,1,0,null)")
             Dim offerts As String() = Nothing
             Suggestions(ecran, Sub(f)
                                    ecran.Quand(Of FrmEnteteSuggest)(Sub(s)
@@ -293,7 +295,7 @@ Public Class SuggestionsTests
                                                                     End Sub)
                                    f._TlbCdes_Button1.PerformClick()
                                End Sub)
-            Assert.Equal({"Aucun", "Nouveau", "M05", "M02", "C01"}, offerts)
+            Assert.Equal({"Aucun", "Nouveau", "M05", "M02", "C01", "M06"}, offerts)
         End Using
     End Sub
 End Class
