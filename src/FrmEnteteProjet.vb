@@ -41,7 +41,7 @@ Friend Class FrmEnteteProjet
 
 		End If
 	End Sub
-	Private Sub FrmCreaBS_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub FrmEnteteProjet_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 		'Mise aux normes des boutons :
 		CmdVa0.Image = My.Resources.ico2.ToBitmap
@@ -204,15 +204,15 @@ Friend Class FrmEnteteProjet
 
 	End Sub
 
-	Private Sub TxtSuggest1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxtProj1.TextChanged, TxtDateDeb.TextChanged, TxtDateFerm.TextChanged
+	Private Sub TxtDate_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxtProj1.TextChanged, TxtDateDeb.TextChanged, TxtDateFerm.TextChanged
 		Call ChangeChampDate(eventSender)
 	End Sub
 
-	Private Sub TxtSuggest1_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxtProj1.DoubleClick, TxtDateDeb.DoubleClick, TxtDateFerm.DoubleClick
+	Private Sub TxtDate_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxtProj1.DoubleClick, TxtDateDeb.DoubleClick, TxtDateFerm.DoubleClick
 		Call DoubleClicChampDate(eventSender)
 	End Sub
 
-	Private Sub TxtSuggest1_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxtProj1.Leave, TxtDateDeb.Leave, TxtDateFerm.Leave
+	Private Sub TxtDate_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxtProj1.Leave, TxtDateDeb.Leave, TxtDateFerm.Leave
 		Call QuitteChampDate(eventSender)
 	End Sub
 

@@ -9,7 +9,7 @@ Friend Class FrmEnteteSuggest
     '++++++++++++++++++++++++++++++++++++++++++++++++++++
     Dim strEmetteur, strChef As String
 
-    Private Sub FrmCreaBS_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmEnteteSuggest_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         CmdVa0.Image = My.Resources.ico2.ToBitmap()
         CmdVa0.Cursor = Cursors.Hand
         CmdVa1.Image = My.Resources.ico3.ToBitmap()

@@ -556,14 +556,14 @@ Friend Class FrmProjets
         AfficheProjets()
     End Sub
 
-    Private Sub C1FGSuggest_Click(sender As Object, e As EventArgs) Handles C1FGProjets.Click
+    Private Sub C1FGProjets_Click(sender As Object, e As EventArgs) Handles C1FGProjets.Click
         If C1FGProjets.Row > 0 Then RemplirDetailsProjet()
     End Sub
-    Private Sub C1FGSuggest_DoubleClick(sender As Object, e As EventArgs) Handles C1FGProjets.DoubleClick
+    Private Sub C1FGProjets_DoubleClick(sender As Object, e As EventArgs) Handles C1FGProjets.DoubleClick
         ' _TlbCdes_Button3 is at index 2, so a double-click on a project runs the modify branch.
         _TlbCdes_Button3.PerformClick()
     End Sub
-    Private Sub C1FGSuggest_KeyUp(sender As Object, e As KeyEventArgs) Handles C1FGProjets.KeyUp
+    Private Sub C1FGProjets_KeyUp(sender As Object, e As KeyEventArgs) Handles C1FGProjets.KeyUp
         ' Also runs on key release, so the details follow keyboard moves through the list.
         If C1FGProjets.Row > 0 Then RemplirDetailsProjet()
     End Sub
