@@ -232,10 +232,10 @@ Friend Class FrmIntervenants
     Private Sub tlbinterv_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TlbInterv_Button1.Click, _TlbInterv_Button3.Click, _TlbInterv_Button5.Click, _TlbInterv_Button7.Click, _TlbInterv_Button9.Click
 
         Dim i As Short
-        Dim eventSender2 As System.Windows.Forms.ToolStripItem = CType(eventSender, System.Windows.Forms.ToolStripItem)
+        Dim Bouton As System.Windows.Forms.ToolStripItem = CType(eventSender, System.Windows.Forms.ToolStripItem)
         ' The position includes the separators, so the buttons sit at 0 (new), 2 (edit), 4
         ' (delete), 6 (print) and 8 (close).
-        i = CShort(eventSender2.Owner.Items.IndexOf(eventSender2))
+        i = CShort(Bouton.Owner.Items.IndexOf(Bouton))
 
         Select Case i
 

@@ -170,9 +170,9 @@ Partial Public Class FrmModelesImp
             ' picks Suggestions, Projets or Personnels, and a negative value means multi-record
             ' printing. For example, -2 is a project template printing several records. Rows with
             ' any other value are not shown in the tree.
-            Dim test = Math.Abs(Modele.Tables(0).Rows(I).Item(2))
+            Dim NumMenu = Math.Abs(Modele.Tables(0).Rows(I).Item(2))
 
-            Select Case test
+            Select Case NumMenu
                 Case 1
                     node = TrvModImp.Nodes.Find("MNU1", True)(0).Nodes.Add(Modele.Tables(0).Rows(I).Item(0), Modele.Tables(0).Rows(I).Item(0), 2)
                 Case 2

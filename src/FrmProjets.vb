@@ -176,14 +176,14 @@ Friend Class FrmProjets
 
     End Sub
     Private Sub RetrouveProjet(ByVal ProjetARetrouver As String)
-        Dim longueur As Short
+        Dim Ligne As Short
 
         ' Searches column 0, the project number, from row 1 so the header is skipped. A result of
         ' 0 or less means not found and clears the details.
-        longueur = C1FGProjets.FindRow(ProjetARetrouver, 1, 0, True)
-        If longueur > 0 Then
-            C1FGProjets.Row = longueur
-            C1FGProjets.ShowCell(longueur, 1)
+        Ligne = C1FGProjets.FindRow(ProjetARetrouver, 1, 0, True)
+        If Ligne > 0 Then
+            C1FGProjets.Row = Ligne
+            C1FGProjets.ShowCell(Ligne, 1)
             RemplirDetailsProjet()
         Else
             EffaceDetail()

@@ -158,12 +158,12 @@ Friend Class FrmSuggestions
 
     '31.10.2014 retrouve et positionne la grille sur une suggestion
     Private Sub RetrouveSuggest(ByVal SuggestARetrouver As String)
-        Dim x As Short
+        Dim Ligne As Short
         ' Searches column 0 from row 1, case-sensitively. A result of 0 or less means no match.
-        x = C1FGSuggest.FindRow(SuggestARetrouver, 1, 0, True)
-        If x > 0 Then
-            C1FGSuggest.Row = x
-            C1FGSuggest.ShowCell(x, 1)
+        Ligne = C1FGSuggest.FindRow(SuggestARetrouver, 1, 0, True)
+        If Ligne > 0 Then
+            C1FGSuggest.Row = Ligne
+            C1FGSuggest.ShowCell(Ligne, 1)
             Call AfficheTextes()
         Else
             TxtDescription.Text = ""

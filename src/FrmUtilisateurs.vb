@@ -5,7 +5,7 @@ Public Class FrmUtilisateurs
     Dim NumActionEnCours As Int16
     Dim vRecUtil As DataSet
     Dim ValCle As String
-    Dim strEmetteur As String
+    Dim strChef As String
 
     Private Sub FrmUtilisateurs_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
@@ -24,7 +24,7 @@ Public Class FrmUtilisateurs
         NumActionEnCours = -1
         RemplirC1Combo(C1Cbo_Em, "Chef d'équipe", "personnel", 3, "Matricule;Nom;Prénom", "matricule,nom,prenom", "where chefequip=1 and situapers=1", "nom", True, False, True, False)
 
-        strEmetteur = ""
+        strChef = ""
         Call LectureUtil("")
     End Sub
 
@@ -34,15 +34,15 @@ Public Class FrmUtilisateurs
     End Sub
     Private Sub C1Cbo_Em_LostFocus(sender As Object, e As EventArgs) Handles C1Cbo_Em.LostFocus
         If C1Cbo_Em.SelectedIndex > 1 Then
-            strEmetteur = C1Cbo_Em.Text
-            TxtNomChef.Text = RechercheNomPrenomPersonnel(strEmetteur)
+            strChef = C1Cbo_Em.Text
+            TxtNomChef.Text = RechercheNomPrenomPersonnel(strChef)
         Else
             If C1Cbo_Em.SelectedIndex = 1 Then
                 Dim FrmIntervenant As New FrmIntervenants
                 FrmIntervenant.ShowDialog()
                 RemplirC1Combo(C1Cbo_Em, "Chef d'équipe", "personnel", 3, "Matricule;Nom;Prénom", "matricule,nom,prenom", "where chefequip=1 and situapers=1", "nom", True, False, True, False)
             End If
-            strEmetteur = ""
+            strChef = ""
             TxtNomChef.Text = ""
         End If
     End Sub
@@ -84,7 +84,7 @@ Public Class FrmUtilisateurs
         ChkDr2.Checked = True
         TxtNomChef.Text = ""
         C1Cbo_Em.SelectedIndex = 0
-        strEmetteur = ""
+        strChef = ""
     End Sub
     Private Sub AfficheDonnee()
 
@@ -104,11 +104,11 @@ Public Class FrmUtilisateurs
             If IsDBNull(row0(1)) Then
                 C1Cbo_Em.SelectedIndex = 0
                 TxtNomChef.Text = ""
-                strEmetteur = ""
+                strChef = ""
             Else
                 C1Cbo_Em.Text = row0(1)
                 TxtNomChef.Text = RechercheNomPrenomPersonnel(C1Cbo_Em.Text)
-                strEmetteur = C1Cbo_Em.Text
+                strChef = C1Cbo_Em.Text
             End If
 
 
@@ -203,9 +203,9 @@ Public Class FrmUtilisateurs
                 strDroits += "0"
             End If
             If NumActionEnCours = 0 Then
-                ExecuteSQL("insert into utilisateurs values(" & FcStr(TxtUtil0.Text) & "," & FcStr(strEmetteur) & "," & FcStr(TxtUtil1.Text) & "," & FcStr(TxtUtil2.Text) & "," & FcStr(TxtUtil3.Text) & "," & FcStr(strDroits) & "," & FcStr(TxtUtil4.Text) & "," & FcStr(TxtUtil5.Text) & ",0)")
+                ExecuteSQL("insert into utilisateurs values(" & FcStr(TxtUtil0.Text) & "," & FcStr(strChef) & "," & FcStr(TxtUtil1.Text) & "," & FcStr(TxtUtil2.Text) & "," & FcStr(TxtUtil3.Text) & "," & FcStr(strDroits) & "," & FcStr(TxtUtil4.Text) & "," & FcStr(TxtUtil5.Text) & ",0)")
             Else
-                ExecuteSQL("update utilisateurs set iduser=" & FcStr(TxtUtil0.Text) & ",matricule=" & FcStr(strEmetteur) & ",nomuser=" & FcStr(TxtUtil1.Text) & ",prenom=" & FcStr(TxtUtil2.Text) & ",mdp=" & FcStr(TxtUtil3.Text) & ",droits=" & FcStr(strDroits) & ",email=" & FcStr(TxtUtil4.Text) & ",repertoire=" & FcStr(TxtUtil5.Text) & " where iduser=" & FcStr(ValCle))
+                ExecuteSQL("update utilisateurs set iduser=" & FcStr(TxtUtil0.Text) & ",matricule=" & FcStr(strChef) & ",nomuser=" & FcStr(TxtUtil1.Text) & ",prenom=" & FcStr(TxtUtil2.Text) & ",mdp=" & FcStr(TxtUtil3.Text) & ",droits=" & FcStr(strDroits) & ",email=" & FcStr(TxtUtil4.Text) & ",repertoire=" & FcStr(TxtUtil5.Text) & " where iduser=" & FcStr(ValCle))
             End If
             ValCle = TxtUtil0.Text
             C1FGUtilisateurs.Enabled = True
