@@ -272,7 +272,7 @@ Friend Class FrmDElem
                 ' doesn't use it.
                 If Bouton.Owner.Items.IndexOf(Bouton) = 0 Then EffaceEcran()
                 ' The add and edit buttons sit at indexes 0 and 2, so this stores 0 or 2.
-                NumActionEnCours = CShort(Bouton.Owner.Items.IndexOf(Bouton))
+                NumActionEnCours = Bouton.Owner.Items.IndexOf(Bouton)
                 ValCle = TxtDElem0.Text
                 FraDelem.Enabled = True
                 CmdVA0.Visible = True

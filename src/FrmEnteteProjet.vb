@@ -266,7 +266,7 @@ Friend Class FrmEnteteProjet
 
 		'pré remplissage de l'autre grille :
 		For j = 1 To C1FGOutils.Rows.Count - 1
-			NewFrm.C1FGSelection.AddItem(C1FGOutils.[Item](j, 0) & Chr(9) & C1FGOutils.[Item](j, 1) & Chr(9) & C1FGOutils.[Item](j, 2))
+			NewFrm.C1FGSelection.AddItem(C1FGOutils.[Item](j, 0) & vbTab & C1FGOutils.[Item](j, 1) & vbTab & C1FGOutils.[Item](j, 2))
 		Next j
 
 		NewFrm.ShowDialog()
@@ -274,7 +274,7 @@ Friend Class FrmEnteteProjet
 			C1FGOutils.Rows.Count = 1
 
 			For j = 1 To NewFrm.C1FGSelection.Rows.Count - 1
-				C1FGOutils.AddItem(NewFrm.C1FGSelection.[Item](j, 0) & Chr(9) & NewFrm.C1FGSelection.[Item](j, 1) & Chr(9) & NewFrm.C1FGSelection.[Item](j, 2))
+				C1FGOutils.AddItem(NewFrm.C1FGSelection.[Item](j, 0) & vbTab & NewFrm.C1FGSelection.[Item](j, 1) & vbTab & NewFrm.C1FGSelection.[Item](j, 2))
 			Next j
 
 		End If
@@ -292,7 +292,7 @@ Friend Class FrmEnteteProjet
 
 		'pré remplissage de l'autre grille :
 		For j = 1 To C1FGEquipes.Rows.Count - 1
-			NewFrm.C1FGSelection.AddItem(C1FGEquipes.[Item](j, 0) & Chr(9) & C1FGEquipes.[Item](j, 1) & Chr(9) & C1FGEquipes.[Item](j, 2))
+			NewFrm.C1FGSelection.AddItem(C1FGEquipes.[Item](j, 0) & vbTab & C1FGEquipes.[Item](j, 1) & vbTab & C1FGEquipes.[Item](j, 2))
 		Next j
 
 		NewFrm.ShowDialog()
@@ -300,7 +300,7 @@ Friend Class FrmEnteteProjet
 			C1FGEquipes.Rows.Count = 1
 
 			For j = 1 To NewFrm.C1FGSelection.Rows.Count - 1
-				C1FGEquipes.AddItem(NewFrm.C1FGSelection.[Item](j, 0) & Chr(9) & NewFrm.C1FGSelection.[Item](j, 1) & Chr(9) & NewFrm.C1FGSelection.[Item](j, 2))
+				C1FGEquipes.AddItem(NewFrm.C1FGSelection.[Item](j, 0) & vbTab & NewFrm.C1FGSelection.[Item](j, 1) & vbTab & NewFrm.C1FGSelection.[Item](j, 2))
 			Next j
 
 		End If

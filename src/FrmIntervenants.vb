@@ -220,7 +220,7 @@ Friend Class FrmIntervenants
         ' The search starts at row 1, below the header row, and relies on vIdent being present in
         ' column 2.
         Do While C1FGInterv(i, 2) <> vIdent
-            i = CShort(i + 1)
+            i = i + 1
         Loop
         C1FGInterv.Row = i
         C1FGInterv.ShowCell(C1FGInterv.Row, 0)
@@ -235,7 +235,7 @@ Friend Class FrmIntervenants
         Dim Bouton As System.Windows.Forms.ToolStripItem = CType(eventSender, System.Windows.Forms.ToolStripItem)
         ' The position includes the separators, so the buttons sit at 0 (new), 2 (edit), 4
         ' (delete), 6 (print) and 8 (close).
-        i = CShort(Bouton.Owner.Items.IndexOf(Bouton))
+        i = Bouton.Owner.Items.IndexOf(Bouton)
 
         Select Case i
 
@@ -251,7 +251,7 @@ Friend Class FrmIntervenants
                     EffaceEcran()
                 End If
                 TabCInterv.SelectedIndex = 0
-                NumActionEnCours = CShort(i)
+                NumActionEnCours = i
                 ' For a new record this is empty, because EffaceEcran ran first; it is only read
                 ' back by the update branch.
                 ValCle = TxtInterv0.Text

@@ -45,7 +45,7 @@ Friend Class FrmProjets
             With DsObj
                 For I = 0 To .Tables(0).Rows.Count - 1
                     ' AddItem splits on tabs, giving rank, matricule and "nom prénom" in one cell.
-                    C1FGEquipes.AddItem(.Tables(0).Rows(I)(0) & Chr(9) & .Tables(0).Rows(I)(1) & Chr(9) & AfficheStr(.Tables(0).Rows(I)(2)) & " " & AfficheStr(.Tables(0).Rows(I)(3)))
+                    C1FGEquipes.AddItem(.Tables(0).Rows(I)(0) & vbTab & .Tables(0).Rows(I)(1) & vbTab & AfficheStr(.Tables(0).Rows(I)(2)) & " " & AfficheStr(.Tables(0).Rows(I)(3)))
                 Next I
                 DsObj.Dispose()
             End With
@@ -110,7 +110,7 @@ Friend Class FrmProjets
         RemplirC1Combo(Me.C1Cbo_Pilote, "Pilote", "personnel", 3, "Matricule;Nom;Prénom", "matricule,nom,prenom", "where peutpiloter=1", "nom", False, True, False, False)
 
         ' Style pour les projets Terminés
-        FiniStyle = C1FGProjets.Styles(CType(20, CellStyleEnum))
+        FiniStyle = C1FGProjets.Styles(CellStyleEnum.FirstCustomStyle)
         FiniStyle.Name = "FiniStyle"
         ' Act projects are shown in red on light yellow.
         FiniStyle.ForeColor = Color.Red
@@ -137,7 +137,7 @@ Friend Class FrmProjets
         AfficheProjets()
     End Sub
     Private Sub TxtDate_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles TxtDate0.TextChanged, TxtDate1.TextChanged
-        ChangeChampDate(CType(eventSender, TextBox))
+        ChangeChampDate(eventSender)
     End Sub
     Private Sub TxtDate_DoubleClick(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles TxtDate0.DoubleClick, TxtDate1.DoubleClick
         DoubleClicPlageDate(TxtDate0, TxtDate1)
@@ -319,10 +319,10 @@ Friend Class FrmProjets
 
                     ' Row 0 is the header, so copying starts at row 1.
                     For I = 1 To C1FGOutils.Rows.Count - 1
-                        frm.C1FGOutils.AddItem(C1FGOutils(I, 0) & Chr(9) & C1FGOutils(I, 1) & Chr(9) & C1FGOutils(I, 2))
+                        frm.C1FGOutils.AddItem(C1FGOutils(I, 0) & vbTab & C1FGOutils(I, 1) & vbTab & C1FGOutils(I, 2))
                     Next I
                     For I = 1 To C1FGEquipes.Rows.Count - 1
-                        frm.C1FGEquipes.AddItem(C1FGEquipes(I, 0) & Chr(9) & C1FGEquipes(I, 1) & Chr(9) & C1FGEquipes(I, 2))
+                        frm.C1FGEquipes.AddItem(C1FGEquipes(I, 0) & vbTab & C1FGEquipes(I, 1) & vbTab & C1FGEquipes(I, 2))
                     Next I
 
                     ' On lance ICI le chargement de la feuille Projet Saisie 
@@ -499,19 +499,19 @@ Friend Class FrmProjets
                 Case 3 : PDCA = strCheck
                 Case 4 : PDCA = strAct
             End Select
-            C1FGProjets.AddItem(DsObj.Tables(0).Rows(I)(0) & Chr(9) &
-                                AfficheDate(0, DsObj.Tables(0).Rows(I)(12)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(11)) & Chr(9) & PDCA & Chr(9) & AfficheStr(DsObj.Tables(0).Rows(I)(2)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(3) & " : " & DsObj.Tables(0).Rows(I)(19) & " " & DsObj.Tables(0).Rows(I)(20)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(1)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(10) & " : " & DsObj.Tables(0).Rows(I)(21) & " " & DsObj.Tables(0).Rows(I)(22)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(5)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(4)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(6)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(7)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(8)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(9)) & Chr(9) &
-                                AfficheStr(DsObj.Tables(0).Rows(I)(3)) & Chr(9) &
+            C1FGProjets.AddItem(DsObj.Tables(0).Rows(I)(0) & vbTab &
+                                AfficheDate(0, DsObj.Tables(0).Rows(I)(12)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(11)) & vbTab & PDCA & vbTab & AfficheStr(DsObj.Tables(0).Rows(I)(2)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(3) & " : " & DsObj.Tables(0).Rows(I)(19) & " " & DsObj.Tables(0).Rows(I)(20)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(1)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(10) & " : " & DsObj.Tables(0).Rows(I)(21) & " " & DsObj.Tables(0).Rows(I)(22)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(5)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(4)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(6)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(7)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(8)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(9)) & vbTab &
+                                AfficheStr(DsObj.Tables(0).Rows(I)(3)) & vbTab &
                                 AfficheStr(DsObj.Tables(0).Rows(I)(10)))
             ' Act projects are styled on columns 1 to 8 of the newly added row. No reset is needed
             ' because rows are rebuilt from scratch.
