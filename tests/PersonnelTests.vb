@@ -128,10 +128,7 @@ Public Class PersonnelTests
                                  f._TlbInterv_Button1.PerformClick()
                                  Saisir(f, "m03", "Petit", "Anne")
                                  ecran.Quand(Of FrmDElem)(Sub(d)
-                                                              d._TlbDElem_Button1.PerformClick()
-                                                              d.TxtDElem0.Text = "TECH"
-                                                              d.TxtDElem1.Text = "Technicien"
-                                                              d.CmdVA0.PerformClick()
+                                                              ReferencesTests.Saisir(d, d._TlbDElem_Button1, "TECH", "Technicien")
                                                               d._TlbDElem_Button7.PerformClick()
                                                           End Sub)
                                  Choisir(f.C1Cbo_Categ, 1)

@@ -232,10 +232,7 @@ Public Class ProjetsTests
             Projets(ecran, Sub(f)
                                ecran.Quand(Of FrmEnteteProjet)(Sub(p)
                                                                    ecran.Quand(Of FrmDElem)(Sub(d)
-                                                                                                d._TlbDElem_Button1.PerformClick()
-                                                                                                d.TxtDElem0.Text = "PRESSE"
-                                                                                                d.TxtDElem1.Text = "Presse 3"
-                                                                                                d.CmdVA0.PerformClick()
+                                                                                                ReferencesTests.Saisir(d, d._TlbDElem_Button1, "PRESSE", "Presse 3")
                                                                                                 d._TlbDElem_Button7.PerformClick()
                                                                                             End Sub)
                                                                    Choisir(p.C1Cbo_Poste, 0)

@@ -14,7 +14,8 @@ Public Class ReferencesTests
                                   job, Sub(f) f._TlbDElem_Button7.PerformClick())
     End Sub
 
-    Private Shared Sub Saisir(f As FrmDElem, bouton As ToolStripButton, code As String, libelle As String)
+    ''' <summary>Presses add or edit, types the code and label, and saves.</summary>
+    Friend Shared Sub Saisir(f As FrmDElem, bouton As ToolStripButton, code As String, libelle As String)
         bouton.PerformClick()
         f.TxtDElem0.Text = code
         f.TxtDElem1.Text = libelle
